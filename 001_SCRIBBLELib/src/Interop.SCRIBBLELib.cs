@@ -1052,4 +1052,32 @@ namespace SCRIBBLELib
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         bool DocxPDF2Docx([MarshalAs(UnmanagedType.BStr)] string strSourceImage, [MarshalAs(UnmanagedType.BStr)] string strOutputDocx);
     }
+    
+    /// <summary>
+    /// The coclass interface. It shares the Guid of _DImageViewer and adds no members; CoClass
+    /// names the class that "new ImageViewer()" creates.
+    /// </summary>
+    [Guid("C9460281-3EED-11D0-A647-00A0C91EF7B9")]
+    [CoClass(typeof(ImageViewerClass))]
+    [ComImport()]
+    public interface ImageViewer : _DImageViewer
+    {
+    }
+    
+    /// <summary>
+    /// The managed side of the control's event source. No caller handles an event of the
+    /// control, so it declares none.
+    /// </summary>
+    [ComVisible(false)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    public interface _DImageViewerEvents_Event
+    {
+    }
+    
+    /// <summary>
+    /// The rotation that RotateMultiPage and RotateMultiPageOnly take. No caller names a value.
+    /// </summary>
+    public enum ROTATE_TYPE
+    {
+    }
 }
