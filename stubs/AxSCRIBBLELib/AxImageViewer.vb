@@ -7,7 +7,8 @@ Public Class AxImageViewer
     Implements System.ComponentModel.ISupportInitialize
 
     ' The document being built: characters by page index, line index and position in the line,
-    ' and the images in the order they were added, one per page.
+    ' and the images in the order they were added, one per page, each as its bytes, its content
+    ' type, and its width and height in EMUs.
     Private pages As New Dictionary(Of Integer, Dictionary(Of Integer, SortedDictionary(Of Integer, Run)))
     Private images As New List(Of Tuple(Of Byte(), String, Long, Long))
 
@@ -41,7 +42,7 @@ Public Class AxImageViewer
             Using image = System.Drawing.Image.FromStream(New MemoryStream(data))
                 Dim format = image.RawFormat.Guid
                 Dim contentType = System.Drawing.Imaging.ImageCodecInfo.GetImageDecoders().First(Function(codec) codec.FormatID = format).MimeType
-                ' Sizes in EMUs, 914400 to the inch.
+                ' 914400 EMUs to the inch, at 96 dpi where the file gives no resolution.
                 Dim dpiX = If(image.HorizontalResolution > 0, image.HorizontalResolution, 96)
                 Dim dpiY = If(image.VerticalResolution > 0, image.VerticalResolution, 96)
                 images.Add(Tuple.Create(data, contentType, CLng(image.Width * 914400L / dpiX), CLng(image.Height * 914400L / dpiY)))
