@@ -194,7 +194,8 @@ Public Class Form1Tests
         Click("Button5")
 
         Assert.Equal({"save c:\test2.docx completed"}, messages)
-        Assert.Equal(2, Pages("c:\test2.docx").Length)
-        Assert.Equal(New String() {"This is text1 (Arial 10pt FF0000 on FFFFFF)"}, Pages("c:\test2.docx")(0))
+        Dim saved = Pages("c:\test2.docx")
+        Assert.Equal(2, saved.Length)
+        Assert.Equal(New String() {"This is text1 (Arial 10pt FF0000 on FFFFFF)"}, saved(0))
     End Sub
 End Class
