@@ -9,7 +9,7 @@ Public Class Form1
     ''' character, then saves to c:\test1.docx.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Read from the calls: the first argument is the page index, the third is the character's
+        ' The first argument is the page index, the third is the character's
         ' position in the line, and the fourth is the line index. "This is text1" has 13
         ' characters, so positions run from 0 to 12. A longer line needs one more call and the
         ' next position for each added character.
